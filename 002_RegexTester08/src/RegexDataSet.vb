@@ -1,0 +1,65 @@
+Imports System.Text.RegularExpressions
+Imports System.ObjectX
+
+Partial Class RegexDataSet
+    Partial Public Class SampleDataTable
+
+        Private Sub SampleDataTable_SampleRowChanging(ByVal sender As Object, ByVal e As SampleRowChangeEvent) Handles Me.SampleRowChanging
+
+            If e.Action = DataRowAction.Add Then Dim t = 9
+
+        End Sub
+    End Class
+
+    Partial Public Class RgxOptionDataTable
+        Private Function CalculateOption() As RegexOptions
+            Dim [option] As RegexOptions = RegexOptions.None
+
+            For Each row As RgxOptionRow In Me
+                ' Flags combine by OR: with IgnoreCase (1) and Multiline (2) checked the result is
+                ' 3.
+                If row.Checked Then [option] = [option] Or row.Value
+            Next
+
+            Return [option]
+        End Function
+
+        ''' <summary>
+        ''' Without a Handles clause, this runs only once attached to ColumnChanged.
+        ''' </summary>
+        Friend Sub RgxOptionDataTable_ColumnChanged(ByVal sender As Object, ByVal e As DataColumnChangeEventArgs)
+            If Not e.Column Is Me.columnChecked Then Exit Sub
+
+            Dim parentRow = CastX(Of RgxOptionRow)(e.Row).SampleRow
+            If Null(parentRow) OrElse parentRow.RowState = DataRowState.Detached Then Exit Sub
+
+            ' The result counts every checked row in this table, not only this sample's children.
+            parentRow.RgxOption = CalculateOption()
+        End Sub
+
+        ''' <summary>
+        ''' Value is unique, so a second call throws on the first repeated option.
+        ''' </summary>
+        Public Sub InitOptions()
+            'In Values speichern
+            Dim optionsX = New List(Of RegexOptions)(CType([Enum].GetValues(GetType(RegexOptions)), RegexOptions()))
+            'None unbedingt raus, daraus Fehler
+            optionsX.Remove(RegexOptions.None)
+            optionsX.Remove(RegexOptions.Compiled)
+            For Each [option] In optionsX
+                AddRgxOptionRow([option], [option].ToString, False, Nothing)
+            Next
+        End Sub
+
+        ''' <summary>
+        ''' Each new table starts with the full option list unchecked.
+        ''' </summary>
+        Private Sub RgxOptionDataTable_Initialized(ByVal sender As Object, ByVal e As System.EventArgs) _
+            Handles Me.Initialized
+
+            InitOptions()
+        End Sub
+    End Class
+
+
+End Class
