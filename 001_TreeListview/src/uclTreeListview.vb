@@ -144,6 +144,13 @@ Public Class uclTreeListview
         _TableFormatter.ColumnWidths(_Columns.Widths)
     End Sub
 
+    ''' <summary>
+    ''' Ob das Control im Designer läuft.
+    ''' </summary>
+    Public Function MyDesignMode() As Boolean
+        Return Me.DesignMode OrElse LicenseManager.UsageMode = LicenseUsageMode.Designtime
+    End Function
+
     Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
 
     End Sub

@@ -61,5 +61,14 @@ Partial Class RegexDataSet
         End Sub
     End Class
 
+    ''' <summary>
+    ''' Für EventDisabler: koppelt RgxOptionDataTable_ColumnChanged ab bzw. an.
+    ''' </summary>
+    Private Sub DisableEvents()
+        RemoveHandler RgxOption.ColumnChanged, AddressOf RgxOption.RgxOptionDataTable_ColumnChanged
+    End Sub
 
+    Private Sub EnableEvents()
+        AddHandler RgxOption.ColumnChanged, AddressOf RgxOption.RgxOptionDataTable_ColumnChanged
+    End Sub
 End Class

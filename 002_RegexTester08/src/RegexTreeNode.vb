@@ -53,7 +53,7 @@ Public Class RegexTreeNode : Inherits clsTreeListViewNode
     ''' GroupInfos is indexed by group number, so it needs an entry for every group up to GroupNumb.
     ''' </summary>
     Public Function SetGroupInfo(ByVal GroupInfos As List(Of clsGroupInfo), ByVal Matches As MatchCollection,
-                                 ByVal MatchNumb As Integer, ByVal GroupNumb As Integer) As RegexTreeNode
+                                 ByVal MatchNumb As Integer, Optional ByVal GroupNumb As Integer = 0) As RegexTreeNode
 
         _Group = Matches(MatchNumb).Groups(GroupNumb)
         _GroupInfo = GroupInfos(GroupNumb)

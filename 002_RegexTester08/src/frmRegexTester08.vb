@@ -162,12 +162,15 @@ Public Class frmRegexTester08
             'Binding trennen
             With DTS
                 Using .EventDisabler.Enter
+                    ' Monos DataGridView legt sonst beim Laden der ersten Zeile eine leere neue Zeile an.
+                    DataGridView1.AllowUserToAddRows = False
                     ' Constraints stay off while rows arrive in file order and are checked again
                     ' when set to True, which throws if the file breaks them.
                     .EnforceConstraints = False
                     .Clear()
                     .ReadXml(fn)
                     .EnforceConstraints = True
+                    DataGridView1.AllowUserToAddRows = True
                 End Using
             End With
             SampleBindingSource = bs
