@@ -33,7 +33,6 @@ Public Class clsTreeListViewNode
             End While
             _Texts(Index) = Value
             _RedrawID = Integer.MinValue
-            _TLV.TreeView.Invalidate()
         End Set
     End Property
 

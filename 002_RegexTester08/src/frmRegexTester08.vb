@@ -210,6 +210,8 @@ Public Class frmRegexTester08
     End Sub
 
     Private Sub ClearOutput()
+        ' Sonst wählt Mono beim Leeren einen alten Knoten aus, dessen GroupInfo nicht mehr passt.
+        tlvMatches.TreeView.SelectedNode = Nothing
         tlvMatches.Nodes.Clear()
         rtbReplaceResult.Clear()
     End Sub

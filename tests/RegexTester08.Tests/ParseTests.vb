@@ -26,7 +26,7 @@ Public Class ParseTests
     Public Sub SelectingNode_SelectsGroupInPatternAndCaptureInText()
         Using frm As frmRegexTester08 = OpenForm(WriteSampleFile())
             frm.rtbSearchpattern.Text = "(?<word>\w+)" & vbLf & "\s(\d+)"
-            frm.rtbToParse.Text = "abc 12"
+            frm.rtbToParse.Text = "abc 12 de 34"
             frm.ParseToolStripMenuItem.PerformClick()
             Dim match As TreeNode = frm.tlvMatches.Nodes(0)
 
@@ -38,6 +38,11 @@ Public Class ParseTests
             frm.tlvMatches.TreeView.SelectedNode = match
             Assert.Equal(frm.rtbSearchpattern.Text, frm.rtbSearchpattern.SelectedText)
             Assert.Equal("abc 12", frm.rtbToParse.SelectedText)
+
+            ' Ein neues Parse mit kürzerem Muster leert den Baum, ohne alte Knoten auszuwählen.
+            frm.rtbSearchpattern.Text = "\d"
+            frm.ParseToolStripMenuItem.PerformClick()
+            Assert.Equal(4, frm.tlvMatches.Nodes.Count)
         End Using
     End Sub
 

@@ -13,6 +13,20 @@ Public Class StartAndMenuTests
     End Sub
 
     <Fact>
+    Public Sub SampleList_KeepsAddedSample_BoxesFollowCurrentSample()
+        Using frm As frmRegexTester08 = OpenForm(WriteSampleFile())
+            ' So legt das Grid eine Zeile an, in die der Name getippt wird.
+            frm.SampleBindingSource.CurrencyManager.AddNew()
+            DirectCast(frm.SampleBindingSource.Current, DataRowView)("Description") = "third"
+            frm.SampleBindingSource.EndEdit()
+            Assert.Equal({"first", "second", "third"}, frm.DTS.Sample.Select(Function(r) r.Description).ToArray())
+            frm.SampleBindingSource.Position = 1
+            Assert.Equal("(\d+)", frm.rtbSearchpattern.Text)
+            Assert.Equal("12 34", frm.rtbToParse.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CheckedOptions_AreOredIntoTheCurrentSample_AndFollowSampleSwitch()
         Using frm As frmRegexTester08 = OpenForm(WriteSampleFile())
             OptionRow(frm, RegexOptions.IgnoreCase).Checked = True
