@@ -45,9 +45,10 @@ Public Class clsTableFormatter
             End If
             columnEnd += _ColumnWidths(i)
             For Each c As Char In If(Texts(i), "")
-                If pos + CharWidth(c) > columnEnd Then Exit For
+                Dim width As Integer = CharWidth(c)
+                If pos + width > columnEnd Then Exit For
                 sb.Append(c)
-                pos += CharWidth(c)
+                pos += width
             Next
             While pos < columnEnd
                 sb.Append(" "c)
