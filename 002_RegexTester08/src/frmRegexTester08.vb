@@ -46,6 +46,8 @@ Public Class frmRegexTester08
             Case "&File\&Quit - no Save"
                 ' Removing the handler before closing skips the settings write and the Save call.
                 RemoveHandler FormClosing, AddressOf frmRegexTester08_FormClosing
+                ' Sonst schreibt Mono beim Beenden die nur gelesene SampleFile-Einstellung leer.
+                My.Application.SaveMySettingsOnExit = False
                 Me.Close()
             Case "&Parse!"
                 Parse()
@@ -146,7 +148,9 @@ Public Class frmRegexTester08
     Private Sub Save()
         ' Validate pushes the focused box's edit into the row first. If validation fails, nothing
         ' is written.
-        If Me.Validate() Then
+        ' Monos Validate tut nichts: ValidateChildren übernimmt die Boxen, EndEdit das Häkchen im Options-Grid.
+        OptionGrid.EndEdit()
+        If Me.ValidateChildren() Then
             DTS.WriteXml(SaveFileDialog1.FileName)
         End If
     End Sub

@@ -61,13 +61,23 @@ Public Class StartAndMenuTests
     Public Sub Save_WritesAllSamplesWithTheirOptions()
         Dim fileName As String = WriteSampleFile()
         Using frm As frmRegexTester08 = OpenForm(fileName)
-            OptionRow(frm, RegexOptions.IgnoreCase).Checked = True
+            ' Getippt, das Feld hat noch den Fokus.
+            frm.rtbComments.Focus()
+            frm.rtbComments.Text = "typed"
+            ' Wie ein Klick auf das Häkchen von IgnoreCase, noch nicht übernommen.
+            Dim cell As DataGridViewCheckBoxCell = frm.OptionGrid.Rows.Cast(Of DataGridViewRow)().First( _
+                Function(r) DirectCast(r.DataBoundItem, DataRowView).Row Is OptionRow(frm, RegexOptions.IgnoreCase)).Cells(0)
+            frm.OptionGrid.CurrentCell = cell
+            frm.OptionGrid.BeginEdit(False)
+            cell.EditingCellFormattedValue = True
+            frm.OptionGrid.NotifyCurrentCellDirty(True)
             frm.SaveToolStripMenuItem.PerformClick()
         End Using
         Using ds As New RegexDataSet
             ds.Clear()
             ds.ReadXml(fileName)
             Assert.Equal(2, ds.Sample.Count)
+            Assert.Equal("typed", ds.Sample(0).Comment)
             Assert.Equal(CInt(RegexOptions.IgnoreCase), ds.Sample(0).RgxOption)
             Assert.Equal(CInt(RegexOptions.Multiline), ds.Sample(1).RgxOption)
             Assert.True(ds.RgxOption.FindByValue(RegexOptions.IgnoreCase).Checked)
@@ -92,6 +102,7 @@ Public Class StartAndMenuTests
         frm.DTS.Sample(0).Searchpattern = "changed"
         frm.QuitNoSaveToolStripMenuItem.PerformClick()
         Assert.True(frm.IsDisposed OrElse Not frm.Visible)
+        Assert.False(Global.RegexTester08.My.MyProject.Application.SaveMySettingsOnExit)
         Assert.Equal(before, IO.File.ReadAllText(fileName))
     End Sub
 
