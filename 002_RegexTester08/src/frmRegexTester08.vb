@@ -245,4 +245,22 @@ Public Class frmRegexTester08
         Dim r As RegexDataSet.SampleRow = SampleBindingSource.At(Of RegexDataSet.SampleRow)()
         UpdateOptions(r)
     End Sub
+
+    Private Sub DataGridView1_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.CurrentCellChanged
+        ' Mono: eine Zeile ohne Sample (die neue Zeile, bevor Mono es anlegt) nicht zur aktuellen machen, sonst stürzt Mono ab.
+        Dim cell As DataGridViewCell = DataGridView1.CurrentCell
+        If cell IsNot Nothing AndAlso cell.OwningRow.DataBoundItem Is Nothing Then
+            DataGridView1.CurrentCell = If(cell.RowIndex > 0, DataGridView1(cell.ColumnIndex, cell.RowIndex - 1), Nothing)
+        End If
+    End Sub
+
+    Private Sub DataGridView1_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
+        ' Monos neue Zeile still übernehmen und neu binden, sonst zeigt Mono sie doppelt oder stürzt ab.
+        If DataGridView1.Rows(e.RowIndex).IsNewRow Then
+            SampleBindingSource.RaiseListChangedEvents = False
+            SampleBindingSource.EndEdit()
+            SampleBindingSource.RaiseListChangedEvents = True
+            DataGridView1.BindingContext = New BindingContext()
+        End If
+    End Sub
 End Class

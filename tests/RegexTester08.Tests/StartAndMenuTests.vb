@@ -15,11 +15,17 @@ Public Class StartAndMenuTests
     <Fact>
     Public Sub SampleList_KeepsAddedSample_BoxesFollowCurrentSample()
         Using frm As frmRegexTester08 = OpenForm(WriteSampleFile())
-            ' So legt das Grid eine Zeile an, in die der Name getippt wird.
-            frm.SampleBindingSource.CurrencyManager.AddNew()
-            DirectCast(frm.SampleBindingSource.Current, DataRowView)("Description") = "third"
-            frm.SampleBindingSource.EndEdit()
-            Assert.Equal({"first", "second", "third"}, frm.DTS.Sample.Select(Function(r) r.Description).ToArray())
+            ' Wie ein Benutzer: in die neue Zeile klicken, den Namen tippen, Return.
+            Dim grid As DataGridView = frm.DataGridView1
+            For Each name As String In {"third", "fourth"}
+                grid.CurrentCell = grid.Rows(grid.NewRowIndex).Cells(0)
+                grid.BeginEdit(True)
+                grid.EditingControl.Text = name
+                grid.NotifyCurrentCellDirty(True)
+                GetType(DataGridView).GetMethod("ProcessEnterKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {Keys.Enter})
+                Application.DoEvents()
+            Next
+            Assert.Equal({"first", "second", "third", "fourth"}, frm.DTS.Sample.Select(Function(r) r.Description).ToArray())
             frm.SampleBindingSource.Position = 1
             Assert.Equal("(\d+)", frm.rtbSearchpattern.Text)
             Assert.Equal("12 34", frm.rtbToParse.Text)
