@@ -111,7 +111,7 @@ Partial Public Class IndentRichTextBox
    ''' ")", Lf gives levels 0, 1, 0.
    ''' </summary>
    Protected Overrides Sub OnTextChanged(ByVal e As System.EventArgs)
-      Static findBracketsOrNewLine As New Regex("((?<=(^|[^\\])(\\\\)*)[\(\)])|\n")
+      Static findBracketsOrNewLine As New Regex("((?<=(^|[^\\])(\\\\)*)[\(\)])|\n|$")
       Static bracketsOnly As New List(Of ValuePair(Of Integer, Integer))
       ' The static list keeps its entries between calls, so it is emptied first.
       bracketsOnly.Clear()

@@ -93,6 +93,8 @@ Public Class frmRegexTester08
         With DTS.Sample
             Dim sampleNew As RegexDataSet.SampleRow = .NewSampleRow()
             Dim sampleOld As RegexDataSet.SampleRow = SampleBindingSource.At(Of RegexDataSet.SampleRow)()
+            ' Ohne aktuelles Sample (leere Liste) gibt es nichts zu klonen.
+            If sampleOld Is Nothing Then Exit Sub
             For Each column As DataColumn In .Columns
                 ' Unique columns are skipped so the clone keeps its own key and AddSampleRow does
                 ' not break uniqueness.
@@ -107,6 +109,8 @@ Public Class frmRegexTester08
         ClearOutput()
         ' Commits a pending checkbox edit before the options are read.
         OptionGrid.EndEdit()
+        ' Ohne aktuelles Sample (leere Liste) gibt es keine Optionen und nichts zu parsen.
+        If SampleBindingSource.Current Is Nothing Then Exit Sub
         Dim ix As Integer
         Dim opts As RegexOptions = SampleBindingSource.At(Of RegexDataSet.SampleRow)().RgxOption.CastX(Of RegexOptions)()
         Dim matchs As MatchCollection

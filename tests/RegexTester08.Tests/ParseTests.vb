@@ -19,6 +19,10 @@ Public Class ParseTests
             Assert.Equal("1.0||de 345", Texts(roots(1)))
             Assert.Equal({"1.1||345", "1.2|word|de"}, roots(1).Nodes.Cast(Of clsTreeListViewNode).Select(AddressOf Texts).ToArray())
             Assert.Equal("ABC=12 de=345", frm.rtbReplaceResult.Text)
+            ' Bei leerer Liste leert Parse! nur die Ausgabe und wirft nicht.
+            frm.DTS.Sample.Clear()
+            frm.ParseToolStripMenuItem.PerformClick()
+            Assert.Equal(0, frm.tlvMatches.Nodes.Count)
         End Using
     End Sub
 

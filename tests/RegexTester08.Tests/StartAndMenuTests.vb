@@ -139,6 +139,10 @@ Public Class StartAndMenuTests
             Assert.Equal(original.Searchpattern, clone.Searchpattern)
             Assert.Equal(original.ToParse, clone.ToParse)
             Assert.Equal(original.Comment, clone.Comment)
+            ' Bei leerer Liste fügt CloneSample nichts hinzu und wirft nicht.
+            frm.DTS.Sample.Clear()
+            frm.CloneSampleToolStripMenuItem.PerformClick()
+            Assert.Equal(0, frm.DTS.Sample.Count)
         End Using
     End Sub
 
