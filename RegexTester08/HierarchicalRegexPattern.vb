@@ -7,7 +7,7 @@ Public Class HierarchicalRegexPattern
    Inherits HierarchicalText(Of clsGroupInfo)
 
    Private _GroupInfos As New List(Of clsGroupInfo)
-   Private Shared _RecordingGroupRegex As New Regex("^(\?<(?<Name>\w+)|(?<NoName>[^?]))", RegexOptions.Compiled)
+   Private Shared _CapturingGroupRegex As New Regex("^(\?<(?<Name>\w+)|(?<NoName>[^?]))", RegexOptions.Compiled)
 
    Public Function Pattern(ByVal Value As String) As HierarchicalRegexPattern
       Me.Text(Value)
@@ -16,7 +16,7 @@ Public Class HierarchicalRegexPattern
       For Each node As clsNode(Of clsGroupInfo) In _Root.AllChildren
          ' A group starting with "?<name" is a named capture. Any first character other than "?"
          ' marks an unnamed one, so "(?:" and lookarounds fail here.
-         Dim m As Match = _RecordingGroupRegex.Match(node.Content.Value)
+         Dim m As Match = _CapturingGroupRegex.Match(node.Content.Value)
          If m.Success Then
             node.Content.Name = m.Groups("Name").Value
          Else
@@ -33,16 +33,16 @@ Public Class HierarchicalRegexPattern
    End Function
 
    Private Sub FillGroupInfosSortedInMatchOrder()
-      Dim namedIndices As New List(Of clsGroupInfo)
+      Dim namedGroupInfos As New List(Of clsGroupInfo)
       For Each node As clsNode(Of clsGroupInfo) In _Root.AllChildren(True)
          If node.Content.Name <> "" Then
-            namedIndices.Add(node.Content)
+            namedGroupInfos.Add(node.Content)
          Else
             _GroupInfos.Add(node.Content)
          End If
       Next
       ' Example: "(?<x>a)(b)" lists b first (group 1) and x second (group 2).
-      _GroupInfos.AddRange(namedIndices)
+      _GroupInfos.AddRange(namedGroupInfos)
    End Sub
 
    Public ReadOnly Property Groupinfos() As List(Of clsGroupInfo)

@@ -112,32 +112,32 @@ Partial Public Class IndentRichTextBox
    ''' </summary>
    Protected Overrides Sub OnTextChanged(ByVal e As System.EventArgs)
       Static findBracketsOrNewLine As New Regex("((?<=(^|[^\\])(\\\\)*)[\(\)])|\n|$")
-      Static bracketsOnly As New List(Of ValuePair(Of Integer, Integer))
+      Static lineIndents As New List(Of ValuePair(Of Integer, Integer))
       ' The static list keeps its entries between calls, so it is emptied first.
-      bracketsOnly.Clear()
+      lineIndents.Clear()
       Dim start As New ValuePair(Of Integer, Integer)(0, 0)
-      bracketsOnly.Add(start)
+      lineIndents.Add(start)
 
-      Dim Counter As Integer
-      Dim lineIndex As Integer
+      Dim bracketBalance As Integer
+      Dim indentLevel As Integer
       For Each m As Match In findBracketsOrNewLine.Matches(Me.Text)
          Select Case m.Value
             Case "("
-               Counter += 1
+               bracketBalance += 1
             Case ")"
-               Counter -= 1
+               bracketBalance -= 1
             Case "", vbLf
-               If Counter > 0 Then
-                  start.Value2 = lineIndex
-                  lineIndex += Counter
+               If bracketBalance > 0 Then
+                  start.Value2 = indentLevel
+                  indentLevel += bracketBalance
                Else
-                  lineIndex += Counter
-                  start.Value2 = lineIndex
+                  indentLevel += bracketBalance
+                  start.Value2 = indentLevel
                End If
                If m.Value = "" Then Exit For
                start = New ValuePair(Of Integer, Integer)(m.Index + 1, 0)
-               bracketsOnly.Add(start)
-               Counter = 0
+               lineIndents.Add(start)
+               bracketBalance = 0
             Case Else
                Stop
          End Select
@@ -145,10 +145,10 @@ Partial Public Class IndentRichTextBox
       ' SelectionIndent applies to the paragraph at the caret, so the caret visits each line start
       ' and is then restored.
       Dim pos As Integer = Me.SelectionStart
-      For Each lineIndexValue As ValuePair(Of Integer, Integer) In bracketsOnly
-         Me.SelectionStart = lineIndexValue.Value1
+      For Each line As ValuePair(Of Integer, Integer) In lineIndents
+         Me.SelectionStart = line.Value1
          ' The extra character width is the base margin that LineIndent subtracts.
-         SelectionIndent = lineIndexValue.Value2 * IndentSize + Me._CharWidth
+         SelectionIndent = line.Value2 * IndentSize + Me._CharWidth
       Next
       Me.SelectionStart = pos
       MyBase.OnTextChanged(e)

@@ -42,11 +42,11 @@ Partial Class RegexDataSet
         ''' </summary>
         Public Sub InitOptions()
             'In Values speichern
-            Dim optionsX = New List(Of RegexOptions)(CType([Enum].GetValues(GetType(RegexOptions)), RegexOptions()))
+            Dim options = New List(Of RegexOptions)(CType([Enum].GetValues(GetType(RegexOptions)), RegexOptions()))
             'None unbedingt raus, daraus Fehler
-            optionsX.Remove(RegexOptions.None)
-            optionsX.Remove(RegexOptions.Compiled)
-            For Each [option] In optionsX
+            options.Remove(RegexOptions.None)
+            options.Remove(RegexOptions.Compiled)
+            For Each [option] In options
                 AddRgxOptionRow([option], [option].ToString, False, Nothing)
             Next
         End Sub

@@ -64,7 +64,7 @@ Partial Class frmRegexTester08
         Me.QuitNoSaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ParseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ReferenceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ReadMeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ManualToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CloneSampleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ResetFontsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -461,7 +461,7 @@ Partial Class frmRegexTester08
         '
         'MenuStripEx1
         '
-        Me.MenuStripEx1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ParseToolStripMenuItem, Me.ReferenceToolStripMenuItem, Me.ReadMeToolStripMenuItem, Me.CloneSampleToolStripMenuItem, Me.ExportToolStripMenuItem, Me.ResetFontsToolStripMenuItem})
+        Me.MenuStripEx1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ParseToolStripMenuItem, Me.ReferenceToolStripMenuItem, Me.ManualToolStripMenuItem, Me.CloneSampleToolStripMenuItem, Me.ExportToolStripMenuItem, Me.ResetFontsToolStripMenuItem})
         Me.MenuStripEx1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStripEx1.Name = "MenuStripEx1"
         Me.MenuStripEx1.Size = New System.Drawing.Size(637, 24)
@@ -511,11 +511,11 @@ Partial Class frmRegexTester08
         Me.ReferenceToolStripMenuItem.Size = New System.Drawing.Size(69, 20)
         Me.ReferenceToolStripMenuItem.Text = "&Reference"
         '
-        'ReadMeToolStripMenuItem
+        'ManualToolStripMenuItem
         '
-        Me.ReadMeToolStripMenuItem.Name = "ReadMeToolStripMenuItem"
-        Me.ReadMeToolStripMenuItem.Size = New System.Drawing.Size(53, 20)
-        Me.ReadMeToolStripMenuItem.Text = "&Manual"
+        Me.ManualToolStripMenuItem.Name = "ManualToolStripMenuItem"
+        Me.ManualToolStripMenuItem.Size = New System.Drawing.Size(53, 20)
+        Me.ManualToolStripMenuItem.Text = "&Manual"
         '
         'CloneSampleToolStripMenuItem
         '
@@ -611,7 +611,7 @@ Partial Class frmRegexTester08
     Friend WithEvents QuitNoSaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ParseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReferenceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ReadMeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ManualToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CloneSampleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OptionGrid As System.Windows.Forms.DataGridView
