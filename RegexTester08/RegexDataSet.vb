@@ -2,15 +2,6 @@ Imports System.Text.RegularExpressions
 Imports System.ObjectX
 
 Partial Class RegexDataSet
-    Partial Public Class SampleDataTable
-
-        Private Sub SampleDataTable_SampleRowChanging(ByVal sender As Object, ByVal e As SampleRowChangeEvent) Handles Me.SampleRowChanging
-
-            If e.Action = DataRowAction.Add Then Dim t = 9
-
-        End Sub
-    End Class
-
     Partial Public Class RgxOptionDataTable
         Private Function CalculateOption() As RegexOptions
             Dim [option] As RegexOptions = RegexOptions.None

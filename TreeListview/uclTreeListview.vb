@@ -176,7 +176,6 @@ Public Class uclTreeListview
             Node = Me.TreeView.Nodes.Add("")
 
             width0 = Node.Bounds.Width
-            width0 = Node.Bounds.Width
 
             ' Each character's width is its text's node width minus the empty node's width. For
             ' example, 16 px empty and 27 px with "W" stores 11 for "W". Only codes 1 to 255 are
